@@ -4,7 +4,6 @@ Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports System.IO
 Imports System.Reflection
-Imports System.Windows.Forms.DialogResult
 Imports Microsoft.Win32
 
 Partial Public Class SelectForm

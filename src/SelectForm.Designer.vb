@@ -414,13 +414,13 @@ Partial Class SelectForm
         'CaOpt_0
         '
         Me.CaOpt_0.AutoSize = True
-        Me.CaOpt_0.Checked = True
         Me.CaOpt_0.Location = New System.Drawing.Point(8, 0)
         Me.CaOpt_0.Name = "CaOpt_0"
         Me.CaOpt_0.Size = New System.Drawing.Size(38, 16)
         Me.CaOpt_0.TabIndex = 5
         Me.CaOpt_0.TabStop = True
         Me.CaOpt_0.Text = "kW"
+        Me.CaOpt_0.Checked = True
         Me.CaOpt_0.UseVisualStyleBackColor = True
         '
         'CaOpt_1

@@ -1,7 +1,6 @@
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.Model
 Imports System.Runtime.InteropServices
-Imports System.Collections.IEnumerator
 Imports System.Drawing.Printing
 Public Class frmPrint
     Private Const PRINTACTION_PROPERTIES As Long = 1
