@@ -329,7 +329,7 @@ NEXT_Y_F:
             If ArgumentCnt = 0 And Not (CStr(PipeArray(0)).Length = 0) Then
                 FpSpread2.ActiveSheet.Cells(7, wjk).Value = Piping_SET(CStr(PipeArray(0)).Substring(0, 2)) & Mid(PipeArray(0), 3, 1)
             Else
-                For wjl = 0 To ArgumentCnt - 1
+                For wjl = 0 To If(ArgumentCnt = 0, -1, ArgumentCnt)
                     FpSpread2.ActiveSheet.Cells(wjl + 7, wjk).Value = Piping_SET(CStr(PipeArray(wjl)).Substring(0, 2)) & Mid(PipeArray(wjl), 3, 1)
                 Next
             End If
