@@ -96,7 +96,8 @@ Public Class frmPrint
         PrinterName = cmbPRTSET.Text
         ' Zero gives the properties dialog no owner window.
         PrinterObj = CType(IntPtr.Zero, Integer)
-        PrinterPort = Nothing
+        ' Empty rather than Nothing: Mono throws NullReferenceException marshalling a Nothing String to a Declare.
+        PrinterPort = ""
 
         ' fModal 1 keeps this call open until the properties dialog is closed; the return value is
         ' not used.
@@ -262,7 +263,7 @@ Public Class frmPrint
                 If SelectForm.FpSpread2.ActiveSheet.Cells(i, 0).Value = "" And i <> SelectForm.FpSpread2.ActiveSheet.RowCount - 1 Then
                     FarPoint.DrawString("-----", fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
                 Else
-                    FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 0).Value, fontH10, Brushes.Black, 215, 450 + 30 * (i + 1))
+                    FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 0).Value, fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
                 End If
 
                 If SelectForm.FpSpread2.ActiveSheet.Cells(i, 1).Value = "" And i <> SelectForm.FpSpread2.ActiveSheet.RowCount - 1 Then

@@ -73,4 +73,12 @@ Friend Module Ui
                           End Sub)
         Return seen
     End Function
+
+    ''' <summary>Runs the action and answers the file dialog it opens with the given path.</summary>
+    Friend Sub ChoosingFile(ByVal action As Action, ByVal path As String)
+        Answering(action, Sub(dialog)
+                              dialog.Controls.OfType(Of ComboBox).First(Function(box) box.GetType() Is GetType(ComboBox) AndAlso box.DropDownStyle <> ComboBoxStyle.DropDownList).Text = path
+                              dialog.AcceptButton.PerformClick()
+                          End Sub)
+    End Sub
 End Module
