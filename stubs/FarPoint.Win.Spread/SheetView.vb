@@ -142,25 +142,23 @@ Namespace FarPoint.Win.Spread
         Public Property HorizontalAlignment As CellHorizontalAlignment
     End Class
 
-    Public Class Columns
-        Private ReadOnly header As Cells
-        Private ReadOnly items As New Dictionary(Of Integer, Column)
+    ''' <summary>Columns or rows by index; each exists from its first use.</summary>
+    Public Class Lines(Of T)
+        Private ReadOnly create As Func(Of Integer, T)
+        Private ReadOnly items As New Dictionary(Of Integer, T)
 
-        Friend Sub New(ByVal labels As Cells)
-            header = labels
-            [Default] = New Column(labels, -1)
+        Friend Sub New(ByVal factory As Func(Of Integer, T))
+            create = factory
         End Sub
 
-        Public ReadOnly Property [Default] As Column
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As Column
+        Default Public ReadOnly Property Item(ByVal index As Integer) As T
             Get
                 Return [Get](index)
             End Get
         End Property
 
-        Public Function [Get](ByVal index As Integer) As Column
-            If Not items.ContainsKey(index) Then items(index) = New Column(header, index)
+        Public Function [Get](ByVal index As Integer) As T
+            If Not items.ContainsKey(index) Then items(index) = create(index)
             Return items(index)
         End Function
 
@@ -169,28 +167,15 @@ Namespace FarPoint.Win.Spread
         End Sub
     End Class
 
-    Public Class Rows
-        Private ReadOnly header As Cells
-        Private ReadOnly items As New Dictionary(Of Integer, Row)
+    Public Class Columns
+        Inherits Lines(Of Column)
 
         Friend Sub New(ByVal labels As Cells)
-            header = labels
+            MyBase.New(Function(index) New Column(labels, index))
+            [Default] = New Column(labels, -1)
         End Sub
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As Row
-            Get
-                Return [Get](index)
-            End Get
-        End Property
-
-        Public Function [Get](ByVal index As Integer) As Row
-            If Not items.ContainsKey(index) Then items(index) = New Row(header, index)
-            Return items(index)
-        End Function
-
-        Friend Sub Clear()
-            items.Clear()
-        End Sub
+        Public ReadOnly Property [Default] As Column
     End Class
 
     Public Class SheetHeader
@@ -213,7 +198,7 @@ Namespace FarPoint.Win.Spread
             ColumnHeader = New SheetHeader(Me)
             RowHeader = New SheetHeader(Me)
             Columns = New Columns(ColumnHeader.Cells)
-            Rows = New Rows(RowHeader.Cells)
+            Rows = New Lines(Of Row)(Function(index) New Row(RowHeader.Cells, index))
         End Sub
 
         Public Property SheetName As String
@@ -223,7 +208,7 @@ Namespace FarPoint.Win.Spread
         Public Property ColumnCount As Integer
         Public ReadOnly Property Cells As Cells
         Public ReadOnly Property Columns As Columns
-        Public ReadOnly Property Rows As Rows
+        Public ReadOnly Property Rows As Lines(Of Row)
         Public ReadOnly Property ColumnHeader As SheetHeader
         Public ReadOnly Property RowHeader As SheetHeader
 
