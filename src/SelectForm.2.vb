@@ -407,7 +407,7 @@ Partial Public Class SelectForm
 		End If
 
 		With openModule
-			.InitialDirectory = My.Application.Info.Description
+			.InitialDirectory = My.Application.Info.DirectoryPath
 
 			'---Input  save file name.
 			If .ShowDialog = Windows.Forms.DialogResult.Cancel Then
@@ -423,6 +423,7 @@ Partial Public Class SelectForm
 		Do While Not EOF(1)
 			strErrorMsg = LineInput(1)
 		Loop
+		FileClose(1)
 		splitData = (Split(strErrorMsg, ","))
 		' Write wraps strings in quotes, so the quotes are stripped before the values go back into
 		' the controls.
@@ -437,8 +438,6 @@ Partial Public Class SelectForm
 		cmb_Et.Text = splitData(5).Replace("""", "")
 		cmb_Ct.Text = splitData(6).Replace("""", "")
 
-		FileClose(1)
-
 		FpSpread2.ActiveSheet.ClearRange(0, 0, FpSpread2.ActiveSheet.RowCount, FpSpread2.ActiveSheet.ColumnCount, False)
 
 		intErrorFlg = CAPACITY_Calc() '選定計算
@@ -446,13 +445,13 @@ Partial Public Class SelectForm
 		' For this equalizer type the picture name uses the first three characters of the top
 		' result; the other type uses five.
 		If cmb_Et.Text = "内部均圧" Or cmb_Et.Text = "Internal" Then
-			If Picture_Name.Substring(0, 3) <> "" Then
+			If Picture_Name <> "" Then
 				Picture_Name = Picture_Name.Substring(0, 3) + ".bmp" '　Product Shape Display
 			Else
 				Picture_Name = "INIT.bmp" '　Product Shape Display
 			End If
 		Else
-			If Picture_Name.Substring(0, 5) <> "" Then
+			If Picture_Name <> "" Then
 				Picture_Name = Picture_Name.Substring(0, 5) + ".bmp" '　Product Shape Display
 			Else
 				Picture_Name = "INIT.bmp" '　Product Shape Display

@@ -29,6 +29,11 @@ Public Class MenuTests
                    Ui.ChoosingFile(Sub() form.mOpen.PerformClick(), file)
                    Assert.Equal({"R404A", "-10.0", "2.0", "10.0", "Welding"}, {form.Cmb_Re.Text, form.TXT_Te.Text, form.TXT_Sc.Text, form.TXT_Ca.Text, form.cmb_Ct.Text})
                    Assert.Equal({"TXB-3N45", "Welding"}, {form.FpSpread2.ActiveSheet.Cells(0, 0).Value, form.FpSpread2.ActiveSheet.Cells(5, 0).Value})
+                   ' Conditions that no product meets open to an empty result.
+                   IO.File.WriteAllText(file, """R404A"",38.0,-10.0,2.0,100.0,""Internal"",""Flare""" & vbCrLf)
+                   Ui.ChoosingFile(Sub() form.mOpen.PerformClick(), file)
+                   Assert.Equal("100.0", form.TXT_Ca.Text)
+                   Assert.Null(form.FpSpread2.ActiveSheet.Cells(0, 0).Value)
                End Sub)
         IO.File.Delete(file)
     End Sub
