@@ -370,7 +370,7 @@ Module InitialDataValue
 
 
             'スプレッドクリア
-            .ActiveSheet.ClearRange(1, 1, .ActiveSheet.RowCount, .ActiveSheet.ColumnCount, False)
+            .ActiveSheet.ClearRange(0, 0, .ActiveSheet.RowCount, .ActiveSheet.ColumnCount, False)
 
             'データ画面更新
             .Refresh()
@@ -573,7 +573,7 @@ Module InitialDataValue
             Next
 
             'スプレッドクリア
-            .ActiveSheet.ClearRange(1, 1, .ActiveSheet.RowCount, .ActiveSheet.ColumnCount, False)
+            .ActiveSheet.ClearRange(0, 0, .ActiveSheet.RowCount, .ActiveSheet.ColumnCount, False)
         End With
         '戻り値
         English_Set = 0

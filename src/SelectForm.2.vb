@@ -27,7 +27,7 @@ Partial Public Class SelectForm
 			TXT_Tc_UPDOWN.Text = "320"
 			Slider_Tc.Value = 32
 			TXT_Te.Value = "-25.0"
-			TXT_Te_UPDOWN.Text = "50.0"
+			TXT_Te_UPDOWN.Text = "-250"
 			'---2009.01.26---蒸発温度範囲を変更。
 			Slider_Tc.Minimum = 20
 			Slider_Tc.Maximum = 50
@@ -157,7 +157,7 @@ Partial Public Class SelectForm
 
 	End Sub
 
-	Private Sub Txt_Sc_UPDOWN_TextChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXT_Sc_UPDOWN.TextAlignChanged
+	Private Sub Txt_Sc_UPDOWN_TextChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXT_Sc_UPDOWN.TextChanged
 		Dim c As Integer = 0
 
 		If Main_Menu.ProductType.Text.Substring(0, 1) = "S" Or Main_Menu.ProductType.Text.Substring(0, 1) = "標" Then
@@ -220,13 +220,13 @@ Partial Public Class SelectForm
 		Else
 			' Rounds subcooling up to the next half degree using only the first digit after the
 			' point. InStr is 1-based, so c is the 0-based index of that digit. "3.2" becomes
-			' "3.5", "3.7" becomes "4.0", and "3.0" and "3.5" stay as they are. Text with no
-			' point, or with the point first, is left unchanged.
+			' "3.5", "3.7" becomes "4.0", "3." becomes "3.0", and "3.0" and "3.5" stay as they
+			' are. Text with no point, or with the point first, is left unchanged.
 			If InStr(TXT_Sc.Text, ".") = 0 Or InStr(TXT_Sc.Text, ".") = 1 Then
 			Else
 				c = InStr(TXT_Sc.Text, ".")
-				If TXT_Sc.Text.Substring(c, 1) = "" Then
-					TXT_Sc.Text = TXT_Sc.Text + ".0"
+				If Mid(TXT_Sc.Text, c + 1, 1) = "" Then
+					TXT_Sc.Text = TXT_Sc.Text + "0"
 				Else
 					Select Case TXT_Sc.Text.Substring(c, 1)
 						Case "1", "2", "3", "4"
@@ -341,8 +341,8 @@ Partial Public Class SelectForm
 		Dim intChrCnt As Integer = 0
 		Dim Picture_Name As String = Nothing
 
-		' A zero or negative capacity blocks selection before any results are cleared.
-		If TXT_Ca.Text <= 0 Then
+		' An empty, zero or negative capacity blocks selection before any results are cleared.
+		If Val(TXT_Ca.Text) <= 0 Then
 			If cmb_Language.Text = "Japanese" Then
 				c = MsgBox("冷却能力を入力してください。", MsgBoxStyle.Exclamation, "ｲﾝﾌｫｰﾒｼｮﾝ")
 			Else
@@ -501,7 +501,7 @@ Partial Public Class SelectForm
 		FileOpen(intFileNumber, saveModule.FileName, OpenMode.Output)
 		' Write separates the fields with commas and quotes strings, which matches the Split and
 		' Replace in mOpen.
-		Write(1, Cmb_Re.Text, TXT_Tc.Value, TXT_Te.Value, TXT_Sc.Text, TXT_Ca.Text, cmb_Et.Text, cmb_Ct.Text)
+		Write(intFileNumber, Cmb_Re.Text, TXT_Tc.Value, TXT_Te.Value, TXT_Sc.Text, TXT_Ca.Text, cmb_Et.Text, cmb_Ct.Text)
 		FileClose(intFileNumber)
 
 

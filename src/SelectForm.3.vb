@@ -63,6 +63,7 @@ Partial Public Class SelectForm
 
             'コマンドラインを取得する
             Dim command As String = CStr(regkey.GetValue(String.Empty))
+            regkey.Close()
             ' Comparing a String with Nothing using = is also true for an empty string, so a blank
             ' value returns Nothing here as well.
             If command = Nothing Then

@@ -40,7 +40,7 @@ Public Class frmPrint
             '******************************
             iCount = 1
             While Not (EOF(iFileFNNumber))
-                strWork = LineInput(1)
+                strWork = LineInput(iFileFNNumber)
                 ' Only the first four lines are used, in the order cmdOK_Click writes them; extra
                 ' lines are ignored, and a shorter file leaves the remaining boxes empty.
                 Select Case iCount
