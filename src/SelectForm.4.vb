@@ -66,7 +66,8 @@ Partial Public Class SelectForm
 
         corr_3 = 0
 
-        ' An empty or zero capacity leaves before the list is cleared, so the grid keeps its previous results.
+        ' An empty or zero capacity leaves before the list is cleared, so the grid keeps its
+        ' previous results.
         If Val(TXT_Ca.Text) = 0 Then '冷却能力=空の場合
             Exit Function
         End If
