@@ -9,8 +9,6 @@ Public Class Main_Menu
     ''' <remarks></remarks>
     Private Sub Main_Menu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim intCntl As Integer = 0
-
         ' 1041 is the Windows LCID for Japanese (Japan); every other user locale falls back to
         ' English.
         If GetUserDefaultLCID() = 1041 Then
@@ -22,12 +20,10 @@ Public Class Main_Menu
         ' タイトル
         Label1.Text = "Creative Technology && Trust"
 
-        intCntl = MainMenuCapSet()
+        MainMenuCapSet()
     End Sub
     Private Sub cmb_Language_Change() Handles cmb_Language.SelectedIndexChanged
-        Dim intCntl As Integer = 0
-
-        intCntl = MainMenuCapSet()
+        MainMenuCapSet()
     End Sub
     Private Sub MenuBTN01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuBTN01.Click
 

@@ -44,7 +44,6 @@ Partial Public Class SelectForm
         Dim wjl As Integer
         Dim ArgumentCnt As Integer
         Dim qrh1 As Double
-        Dim qwh1 As Double
         Dim pi1 As Double
         Dim Chk_NP As Double
         Dim Chk_Index As Double
@@ -278,17 +277,14 @@ Partial Public Class SelectForm
 
                     pi = Val(Cool_Cap) * 1.8
 
-                    qwh1 = deg_AH
-
-
                     '通常仕様
-                    If qwh1 >= po And qwh1 <= pi Then
+                    If deg_AH >= po And deg_AH <= pi Then
                         wjk = wjk + 1
                         ' Fields in order are: difference, pipe, pipe type, equalizer, connection,
                         ' size, sub sizes, capacity. The first field pads to at least three
                         ' integer digits (7.5 becomes "007.50"). No field may contain "|", because
                         ' the entry is split on it below.
-                        SortDataList.Items.Add(Format(Math.Abs(CDbl(Format(Cool_Cap, "##0.00")) - qwh1), "#000.00") & "|" &
+                        SortDataList.Items.Add(Format(Math.Abs(CDbl(Format(Cool_Cap, "##0.00")) - deg_AH), "#000.00") & "|" &
                                                Pipe & "|" & PipeType & "|" &
                                                cmb_Et.Text & "|" & cmb_Ct.Text & "|" &
                                                PipeSize & "|" &
@@ -301,7 +297,6 @@ NEXT_Y_F:
 
         Next
 
-        ConvertArray = Nothing
         ' wjk is reused as the result column. Each list entry fills one column of FpSpread2.
         For wjk = 0 To SortDataList.Items.Count - 1
             ConvertArray = Split(SortDataList.Items(wjk), "|")

@@ -105,12 +105,9 @@ Partial Public Class SelectForm
     'Rev.History    :   R0.00    2012/08/06
     '*****************************************************************************************************************
     Private Function Init_Set() As Object
-        Dim iReturn As Integer
-        iReturn = 0
-
         ' This clears every cell of FpSpread2's active sheet before the start image is shown.
         FpSpread2.ActiveSheet.ClearRange(0, 0, FpSpread2.ActiveSheet.RowCount, FpSpread2.ActiveSheet.ColumnCount, False)
-        iReturn = ProductPicture("INIT.bmp")
+        ProductPicture("INIT.bmp")
         Init_Set = 0
         Exit Function
     End Function
@@ -153,7 +150,6 @@ Partial Public Class SelectForm
 
     Private Function Pc_SET() As Object
         Dim iRowClm  As Integer
-        Dim iReturn As Integer
 
         For iRowClm = 0 To FpSpread1.ActiveSheet.RowCount - 1
 
@@ -177,7 +173,7 @@ Partial Public Class SelectForm
         TXT_Ld.Text = LBL_Ld_T.Text
 
         '*************** ΔP_Pc_Pc-Pe-Pd
-        iReturn = DeltaP_Set()
+        DeltaP_Set()
         '************************************** ΔP_Pc
         '***凝縮過冷却ありPc(Tc)
         For iRowClm = 0 To FpSpread1.ActiveSheet.RowCount - 1
@@ -235,7 +231,6 @@ Partial Public Class SelectForm
     Private Function Pe_SET() As Object
         Dim dbTemp As Double
         Dim iRowClm As Integer
-        Dim iReturn As Integer
 
         For iRowClm = 0 To FpSpread1.ActiveSheet.RowCount - 1
 
@@ -257,7 +252,7 @@ Partial Public Class SelectForm
         Next
 
         '***************ΔP_Pe_Pc-Pe-Pd
-        iReturn = DeltaP_Set()
+        DeltaP_Set()
 
 
         'TXT_tc =TXT_Tc+Sc

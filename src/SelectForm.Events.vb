@@ -8,8 +8,6 @@ Partial Public Class SelectForm
 	Inherits System.Windows.Forms.Form
 
 	Private Sub SelectForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-		Dim c As Integer = 0
-
 		' A product type whose first character is "S" or "標" takes the S settings and every other
 		' type takes the L branch. The same test is repeated in the handlers below. Substring(0,
 		' 1) throws if the product type text is empty.
@@ -41,18 +39,18 @@ Partial Public Class SelectForm
 		'-----初期設定-----2004/4/26追加
 		cmb_Language.Text = Main_Menu.cmb_Language.Text
 		If cmb_Language.Text = "Japanese" Then
-			c = Japanese_Set()
+			Japanese_Set()
 
 		Else
-			c = English_Set()
+			English_Set()
 		End If
 
 		Refresh()
 		Refrigerant_Import() '新冷媒データファイルを読み込み
 		Product_Import()	'------PRODUCTデータファイルを読み込み
-		c = Pc_SET() 'System Evaporating Capacity Setting
-		c = Pe_SET() 'Setting of Capacity
-		c = Ld_SET() 'Unselect Btn N0.2 2004/4/26　追加
+		Pc_SET() 'System Evaporating Capacity Setting
+		Pe_SET() 'Setting of Capacity
+		Ld_SET() 'Unselect Btn N0.2 2004/4/26　追加
 		LBL_Corp.Text = "Creative Technology && Trust"
 		' Set last, so that Cmb_Re_TextChanged ignores the text changes made while the form loads;
 		' until then only the explicit calls above run.
@@ -74,25 +72,21 @@ Partial Public Class SelectForm
     End Sub
 
 	Private Sub Cmb_Re_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cmb_Re.TextChanged
-		Dim c As Integer = 0
-
 		' Changing the refrigerant recalculates only after loading and only when the sheet already
 		' has data.
 		If intFlg = 1 Then
 			If FpSpread1.ActiveSheet.Cells(0, 0).Value <> "" Then
-				c = Pc_SET() 'System Evaporating Capacity Setting
-				c = Pe_SET() 'Setting of Capacity
-				c = Ld_SET() 'Unselect Btn N0.2 2004/4/26　追加
-				c = Init_Set() 'Set Initial Values
+				Pc_SET() 'System Evaporating Capacity Setting
+				Pe_SET() 'Setting of Capacity
+				Ld_SET() 'Unselect Btn N0.2 2004/4/26　追加
+				Init_Set() 'Set Initial Values
 			End If
         End If
 
     End Sub
 
 	Private Sub Slider_Tc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_Tc.ChangeUICues
-
 		Dim c As Double
-		Dim i As Integer = 0
 
 		c = Slider_Tc.Value
 		'---スライダーの値を条件整理
@@ -106,33 +100,27 @@ Partial Public Class SelectForm
 		' The UPDOWN box keeps the temperature in tenths, for example 32.0 becomes 320.
 		TXT_Tc_UPDOWN.Text = Val(TXT_Tc.Value) * 10 '2011.06.29　
 
-		i = Init_Set()
+		Init_Set()
 
 	End Sub
 
 	Private Sub Slider_Tc_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slider_Tc.Scroll
-		Dim c As Integer = 0
-
 		'---Display Change
 		TXT_Tc.Value = Slider_Tc.Value.ToString("##0.0")
 		TXT_Tc_UPDOWN.Text = Val(TXT_Tc.Value) * 10 '2011.06.29　
 
-		c = Init_Set()
+		Init_Set()
 
 	End Sub
 
 	Private Sub TXT_Tc_ValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_Tc.ValueChanged
-		Dim c As Integer = 0
-
 		' A condensing change runs Pc_SET before Init_Set; an evaporating change runs Pe_SET
 		' instead.
-		c = Pc_SET() 'System Evaporating Capacity Setting
-		c = Init_Set() 'Set Initial Values
+		Pc_SET() 'System Evaporating Capacity Setting
+		Init_Set() 'Set Initial Values
     End Sub
 
 	Private Sub TXT_Te_UPDOWN_TextChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXT_Te_UPDOWN.TextChanged
-		Dim c As Integer = 0
-
 		If Main_Menu.ProductType.Text.Substring(0, 1) = "S" Or Main_Menu.ProductType.Text.Substring(0, 1) = "標" Then
 			' The UPDOWN boxes hold tenths of a degree. Here 100 to -700 covers 10.0 to -70.0, and
 			' the other branch covers -25.0 to -60.0. Values outside the range leave TXT_Te
@@ -145,21 +133,17 @@ Partial Public Class SelectForm
 				TXT_Te.Value = (TXT_Te_UPDOWN.Text / 10).ToString("###0.0")
 			End If
 		End If
-		c = Init_Set()
+		Init_Set()
 
 	End Sub
 
 	Private Sub TXT_Te_ValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_Te.ValueChanged
-		Dim c As Integer = 0
-
-		c = Pe_SET() 'Setting of Capacity
-		c = Init_Set() 'Set Initial Values
+		Pe_SET() 'Setting of Capacity
+		Init_Set() 'Set Initial Values
 
 	End Sub
 
 	Private Sub Txt_Sc_UPDOWN_TextChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXT_Sc_UPDOWN.TextChanged
-		Dim c As Integer = 0
-
 		If Main_Menu.ProductType.Text.Substring(0, 1) = "S" Or Main_Menu.ProductType.Text.Substring(0, 1) = "標" Then
 			If TXT_Sc_UPDOWN.Text <= 100 And TXT_Sc_UPDOWN.Text >= -700 Then
 				TXT_Sc.Text = Format(Val(TXT_Sc_UPDOWN.Text) / 10, "###0.0")	'0.25の時対応
@@ -169,21 +153,19 @@ Partial Public Class SelectForm
 				TXT_Sc.Text = (TXT_Sc_UPDOWN.Text / 10).ToString("###0.0")
 			End If
 		End If
-		c = Init_Set()
+		Init_Set()
 
     End Sub
 
 	Private Sub TXT_Sc_ValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_Sc.ValueChanged
-		Dim c As Object
-
 		If Main_Menu.ProductType.Text.Substring(0, 1) = "S" Or Main_Menu.ProductType.Text.Substring(0, 1) = "標" Then
 			' A value above 40 is reset to 20.0, and the handler exits before the liquid
 			' temperature and Init_Set are updated.
 			If Convert.ToDouble(TXT_Sc.Value) > 40 Then
 				If cmb_Language.Text = "Japanese" Then
-					c = MsgBox("入力した数値が範囲外です。( 0.0-10.0 )", MsgBoxStyle.Exclamation, "ｲﾝﾌｫｰﾒｼｮﾝ")
+					MsgBox("入力した数値が範囲外です。( 0.0-10.0 )", MsgBoxStyle.Exclamation, "ｲﾝﾌｫｰﾒｼｮﾝ")
 				Else
-					c = MsgBox("The numerical value is outside the range.( 0.0-10.0 )", MsgBoxStyle.Exclamation, "information")
+					MsgBox("The numerical value is outside the range.( 0.0-10.0 )", MsgBoxStyle.Exclamation, "information")
 				End If
 				TXT_Sc.Value = "20.0"
 				Exit Sub
@@ -192,9 +174,9 @@ Partial Public Class SelectForm
 			' A value above 70 is clamped to 70.0 and the handler exits without recalculating.
 			If Convert.ToDouble(TXT_Sc.Value) > 70 Then
 				If cmb_Language.Text = "Japanese" Then
-					c = MsgBox("入力した数値が範囲外です。( 0.0-70.0 )", MsgBoxStyle.Exclamation, "ｲﾝﾌｫｰﾒｼｮﾝ")
+					MsgBox("入力した数値が範囲外です。( 0.0-70.0 )", MsgBoxStyle.Exclamation, "ｲﾝﾌｫｰﾒｼｮﾝ")
 				Else
-					c = MsgBox("The numerical value is outside the range.( 0.0-70.0 )", MsgBoxStyle.Exclamation, "information")
+					MsgBox("The numerical value is outside the range.( 0.0-70.0 )", MsgBoxStyle.Exclamation, "information")
 				End If
 				TXT_Sc.Value = "70.0"
 				Exit Sub
@@ -205,7 +187,7 @@ Partial Public Class SelectForm
 		' 33.0. Writing TXT_Ld fires TXT_Ld_TextChange, which runs Ld_SET and Init_Set.
 		LBL_Ld_T.Text = (Convert.ToDouble(TXT_Tc.Value) - Convert.ToDouble(TXT_Sc.Value)).ToString("###0.0")
 		TXT_Ld.Text = LBL_Ld_T.Text
-		c = Init_Set()
+		Init_Set()
 
 	End Sub
 
@@ -242,10 +224,8 @@ Partial Public Class SelectForm
     End Sub
 
 	Private Sub TXT_Ld_TextChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXT_Ld.TextChanged
-		Dim c As Integer = 0
-
-		c = Ld_SET() 'Unselect Btn N0.2 2004/4/26　追加
-		c = Init_Set()
+		Ld_SET() 'Unselect Btn N0.2 2004/4/26　追加
+		Init_Set()
     End Sub
 
 	Private Sub CaOpt_0_CheckedChanged()
@@ -257,8 +237,6 @@ Partial Public Class SelectForm
 	End Sub
 
 	Private Sub TXT_Ca_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_Ca.ValueChanged
-		Dim c As Integer = 0
-
 		' Capacity above 1000 is reset to 100, and a negative value to 0.1. With Option Strict Off
 		' the text is compared as a number.
 		If TXT_Ca.Text > 1000 Then
@@ -268,7 +246,7 @@ Partial Public Class SelectForm
 		End If
 
 		TXT_Ca_UPDOWN.Text = (TXT_Ca.Text * 10).ToString("###0.0")
-		c = Init_Set()
+		Init_Set()
 
 	End Sub
 
@@ -282,8 +260,6 @@ Partial Public Class SelectForm
 	End Sub
 
 	Private Sub TXT_Pd_ValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_Pd.ValueChanged
-		Dim c As Integer = 0
-
 		' A pressure drop outside 0 to 1 is reset to 0. Anything that rounds above 25 hundredths
 		' is then clamped to 0.25, so 0.3 gives "30", which becomes 0.25.
 		If Convert.ToDouble(TXT_Pd.Value) > 1 Then
@@ -298,21 +274,19 @@ Partial Public Class SelectForm
 		' The UPDOWN box holds hundredths, so 0.25 is shown as "25".
 		TXT_Pd_UPDOWN.Text = (Convert.ToDouble(TXT_Pd.Value) * 100).ToString("##0")
 		' DeltaP_Set runs before Init_Set, so the initial values see the new pressure drop.
-		c = DeltaP_Set()
-		c = Init_Set()
+		DeltaP_Set()
+		Init_Set()
 	End Sub
 
 	Private Sub TXT_Pd_LostForcus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_Pd.LostFocus
-		Dim c As Object
-
 
 		' The message appears only for S types, but focus is returned to the box for every type.
 		If Val(TXT_Pd.Text) > 0.25 Then
 			If Main_Menu.ProductType.Text.Substring(0, 1) = "S" Or Main_Menu.ProductType.Text.Substring(0, 1) = "標" Then
 				If cmb_Language.Text = "Japanese" Then
-					c = MsgBox("入力した数値が範囲外です。( 0.0-0.25 )", MsgBoxStyle.Exclamation, "ｲﾝﾌｫｰﾒｼｮﾝ")
+					MsgBox("入力した数値が範囲外です。( 0.0-0.25 )", MsgBoxStyle.Exclamation, "ｲﾝﾌｫｰﾒｼｮﾝ")
 				Else
-					c = MsgBox("The numerical value is outside the range.( 0.0 - 0.25 )", MsgBoxStyle.Exclamation, "information")
+					MsgBox("The numerical value is outside the range.( 0.0 - 0.25 )", MsgBoxStyle.Exclamation, "information")
 				End If
 
 			End If
@@ -325,28 +299,22 @@ Partial Public Class SelectForm
 	End Sub
 
 	Private Sub cmb_Et_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_Et.Click
-		Dim c As Integer = 0
-
-		c = Init_Set() 'Set Initial Values
+		Init_Set() 'Set Initial Values
 	End Sub
 
 	Private Sub cmb_Ct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_Ct.Click
-		Dim c As Integer = 0
-
-		c = Init_Set() 'Set Initial Values
+		Init_Set() 'Set Initial Values
     End Sub
 
 	Private Sub SelectBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectBTN.Click
-		Dim c As Object
-		Dim intChrCnt As Integer = 0
 		Dim Picture_Name As String = Nothing
 
 		' An empty, zero or negative capacity blocks selection before any results are cleared.
 		If Val(TXT_Ca.Text) <= 0 Then
 			If cmb_Language.Text = "Japanese" Then
-				c = MsgBox("冷却能力を入力してください。", MsgBoxStyle.Exclamation, "ｲﾝﾌｫｰﾒｼｮﾝ")
+				MsgBox("冷却能力を入力してください。", MsgBoxStyle.Exclamation, "ｲﾝﾌｫｰﾒｼｮﾝ")
 			Else
-				c = MsgBox("Please input the System cooling capacity.", MsgBoxStyle.Exclamation, "information")
+				MsgBox("Please input the System cooling capacity.", MsgBoxStyle.Exclamation, "information")
 			End If
 			TXT_Ca.Focus()
 			Exit Sub
@@ -354,7 +322,7 @@ Partial Public Class SelectForm
 
 		' The picture is reset first, so a search that fails does not leave the previous product
 		' shown.
-		c = ProductPicture("INIT.bmp") '　Product Shape Display
+		ProductPicture("INIT.bmp") '　Product Shape Display
 
 		' The results are cleared before calculating, because an empty cell (0, 0) is how "no
 		' matching product" is detected below.
@@ -362,7 +330,7 @@ Partial Public Class SelectForm
 		CAPACITY_Calc()
 
 		If FpSpread2.ActiveSheet.Cells(0, 0).Value = "" Then
-			intChrCnt = ProductPicture("NONE.bmp") '　Product Shape Display
+			ProductPicture("NONE.bmp") '　Product Shape Display
 			If cmb_Language.Text = "Japanese" Then
 				MsgBox("条件に合う製品がございません。")
 			Else
@@ -373,9 +341,9 @@ Partial Public Class SelectForm
 			' same file.
 			Picture_Name = CStr(FpSpread2.ActiveSheet.Cells(0, 0).Value).Substring(0, 3)
 			If cmb_Et.Text = "内部均圧" Or cmb_Et.Text = "Internal" Then
-				intChrCnt = ProductPicture(Picture_Name + ".bmp") '　Product Shape Display FSE,BSE共用
+				ProductPicture(Picture_Name + ".bmp") '　Product Shape Display FSE,BSE共用
 			Else
-				intChrCnt = ProductPicture(Picture_Name + ".bmp") '　Product Shape Display FSE,BSE共用
+				ProductPicture(Picture_Name + ".bmp") '　Product Shape Display FSE,BSE共用
 			End If
 
 			' An FSE result also shows the note about the FRE type.
@@ -393,20 +361,19 @@ Partial Public Class SelectForm
 	End Sub
 
 	Private Sub mOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mOpen.Click
-		Dim splitData() As String = New String(6) {}
-		Dim openModule As New OpenFileDialog()
-		Dim intErrorFlg As Integer = 0
+		Dim splitData() As String
+		Dim openDialog As New OpenFileDialog()
 		Dim Picture_Name As String = Nothing
-		Dim strErrorMsg As String = Nothing
+		Dim strLine As String = Nothing
 
 		If Main_Menu.ProductType.Text.Substring(0, 1) = "S" Or Main_Menu.ProductType.Text.Substring(0, 1) = "標" Then
-			openModule.Filter = "(*.EXPS)|*.EXPS"
+			openDialog.Filter = "(*.EXPS)|*.EXPS"
 		Else
-			openModule.Filter = "(*.EXPL)|*.EXPL"
+			openDialog.Filter = "(*.EXPL)|*.EXPL"
 
 		End If
 
-		With openModule
+		With openDialog
 			.InitialDirectory = My.Application.Info.DirectoryPath
 
 			'---Input  save file name.
@@ -417,14 +384,14 @@ Partial Public Class SelectForm
 		End With
 
 		'---Read the selected file name.
-		FileOpen(1, openModule.FileName, OpenMode.Input)
+		FileOpen(1, openDialog.FileName, OpenMode.Input)
 		' Only the last line of the file is kept. It must hold seven comma-separated fields in the
 		' order mSave writes them: refrigerant, Tc, Te, Sc, capacity, cmb_Et, cmb_Ct.
 		Do While Not EOF(1)
-			strErrorMsg = LineInput(1)
+			strLine = LineInput(1)
 		Loop
 		FileClose(1)
-		splitData = (Split(strErrorMsg, ","))
+		splitData = Split(strLine, ",")
 		' Write wraps strings in quotes, so the quotes are stripped before the values go back into
 		' the controls.
 		Cmb_Re.Text = splitData(0).Replace("""", "")
@@ -440,7 +407,7 @@ Partial Public Class SelectForm
 
 		FpSpread2.ActiveSheet.ClearRange(0, 0, FpSpread2.ActiveSheet.RowCount, FpSpread2.ActiveSheet.ColumnCount, False)
 
-		intErrorFlg = CAPACITY_Calc() '選定計算
+		CAPACITY_Calc() '選定計算
 		Picture_Name = FpSpread2.ActiveSheet.Cells(0, 0).Value
 		' For this equalizer type the picture name uses the first three characters of the top
 		' result; the other type uses five.
@@ -457,17 +424,14 @@ Partial Public Class SelectForm
 				Picture_Name = "INIT.bmp" '　Product Shape Display
 			End If
 		End If
-		intErrorFlg = ProductPicture(Picture_Name) '　Product Shape Display
+		ProductPicture(Picture_Name) '　Product Shape Display
 
 	End Sub
 
 	Private Sub mSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mSave.Click
-		Dim intFileNumber As Integer = 0, intErrorFlg As Integer = 0, intErrorNum As Integer = 0
+		Dim intFileNumber As Integer
+		Dim saveDialog As New SaveFileDialog()
 
-
-		Dim saveModule As New SaveFileDialog()
-
-		intFileNumber = 0
 		' Saving is refused while there is no selection result.
 		If FpSpread2.ActiveSheet.Cells(0, 0).Value = "" Then
 			If cmb_Language.Text = "Japanese" Then
@@ -479,26 +443,26 @@ Partial Public Class SelectForm
 		End If
 
 		If Main_Menu.ProductType.Text.Substring(0, 1) = "S" Or Main_Menu.ProductType.Text.Substring(0, 1) = "標" Then
-			saveModule.Filter = "(*.EXPS)|*.EXPS"
+			saveDialog.Filter = "(*.EXPS)|*.EXPS"
 		Else
-			saveModule.Filter = "(*.EXPL)|*.EXPL"
+			saveDialog.Filter = "(*.EXPL)|*.EXPL"
 		End If
 
-		saveModule.InitialDirectory = My.Application.Info.DirectoryPath
+		saveDialog.InitialDirectory = My.Application.Info.DirectoryPath
 
 		'---Input  save file name.
-		If saveModule.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+		If saveDialog.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 			Exit Sub
 		End If
 
-		If saveModule.FileName = "" Then
+		If saveDialog.FileName = "" Then
 			Exit Sub
 		End If
 
 		'---Read free file name
 		intFileNumber = FreeFile()
 
-		FileOpen(intFileNumber, saveModule.FileName, OpenMode.Output)
+		FileOpen(intFileNumber, saveDialog.FileName, OpenMode.Output)
 		' Write separates the fields with commas and quotes strings, which matches the Split and
 		' Replace in mOpen.
 		Write(intFileNumber, Cmb_Re.Text, TXT_Tc.Value, TXT_Te.Value, TXT_Sc.Text, TXT_Ca.Text, cmb_Et.Text, cmb_Ct.Text)
@@ -516,13 +480,13 @@ Partial Public Class SelectForm
 	End Sub
 
 	Private Sub mCopy_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mCopy.Click
-		Dim strErrorMsg As String = Nothing
+		Dim strClip As String = Nothing
 
-		strErrorMsg = FpSpread2.ActiveSheet.GetClipValue(0, 0, FpSpread2.ActiveSheet.RowCount, FpSpread2.ActiveSheet.ColumnCount)
+		strClip = FpSpread2.ActiveSheet.GetClipValue(0, 0, FpSpread2.ActiveSheet.RowCount, FpSpread2.ActiveSheet.ColumnCount)
 		' Nothing is copied when the result range is empty.
-		If strErrorMsg <> vbNullString Then
+		If strClip <> vbNullString Then
 			FpSpread2.ClipboardOptions = ClipboardOptions.AllHeaders
-			System.Windows.Forms.Clipboard.SetText(strErrorMsg)
+			System.Windows.Forms.Clipboard.SetText(strClip)
 		End If
 	End Sub
 

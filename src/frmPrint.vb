@@ -87,12 +87,10 @@ Public Class frmPrint
     End Sub
 
     Private Sub CmdProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProperties.Click
-        Dim RetVal As String
         Dim PrinterName As String 'プリンタ名
         Dim PrinterPort As String 'プリンタが接続されているポート
         Dim PrinterObj As Integer
 
-        RetVal = Nothing
         PrinterName = cmbPRTSET.Text
         ' Zero gives the properties dialog no owner window.
         PrinterObj = CType(IntPtr.Zero, Integer)
@@ -101,8 +99,8 @@ Public Class frmPrint
 
         ' fModal 1 keeps this call open until the properties dialog is closed; the return value is
         ' not used.
-        RetVal = SHInvokePrinterCommand(PrinterObj, PRINTACTION_PROPERTIES, _
-                                        PrinterName, PrinterPort, 1)
+        SHInvokePrinterCommand(PrinterObj, PRINTACTION_PROPERTIES, _
+                               PrinterName, PrinterPort, 1)
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
