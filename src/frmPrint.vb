@@ -170,7 +170,7 @@ Public Class frmPrint
         Dim i              As Integer
         Dim cacal          As Double
 
-        Dim FarPoint       As Graphics 'FarPoint
+        Dim g              As Graphics
         Dim F_FNT_NAME    As String    '印字フォント名
 
         If SelectForm.cmb_Language.Text = "Japanese" Then
@@ -197,34 +197,34 @@ Public Class frmPrint
 
         fontH18B = New Font(F_FNT_NAME, 18, FontStyle.Bold)
 
-        FarPoint = e.Graphics
+        g = e.Graphics
 
-        FarPoint.DrawString("FAX", fontH18B, Brushes.Black, 45, 30)
-        FarPoint.DrawString(txtPrtTo0.Text, fontH18B, Brushes.Black, 90, 70)
+        g.DrawString("FAX", fontH18B, Brushes.Black, 45, 30)
+        g.DrawString(txtPrtTo0.Text, fontH18B, Brushes.Black, 90, 70)
         ' 72 + 18 * 2 = 108 and 70 + 15 * 2 = 100, so the second line is indented under the first.
-        FarPoint.DrawString(txtPrtTo1.Text, fontH18B, Brushes.Black, 72 + 18 * 2, 70 + 15 * 2)
+        g.DrawString(txtPrtTo1.Text, fontH18B, Brushes.Black, 72 + 18 * 2, 70 + 15 * 2)
 
-        FarPoint.DrawLine(Pens.Black, 72, 125, 468, 125)
-        FarPoint.DrawLine(Pens.Black, 72, 125 + 5, 468, 125 + 5)
+        g.DrawLine(Pens.Black, 72, 125, 468, 125)
+        g.DrawLine(Pens.Black, 72, 125 + 5, 468, 125 + 5)
 
         'Fromは右側に配置する。
-        FarPoint.DrawString("発信元", fontH12, Brushes.Black, 540, 90)
-        FarPoint.DrawString(txtPrtFrom0.Text, fontH12, Brushes.Black, 540, 120)
-        FarPoint.DrawString(txtPrtFrom1.Text, fontH12, Brushes.Black, 540 + 18, 120 + 18)
+        g.DrawString("発信元", fontH12, Brushes.Black, 540, 90)
+        g.DrawString(txtPrtFrom0.Text, fontH12, Brushes.Black, 540, 120)
+        g.DrawString(txtPrtFrom1.Text, fontH12, Brushes.Black, 540 + 18, 120 + 18)
 
 
         ' Underlines the sender block, from x 540 to 790 at y 157.
-        FarPoint.DrawLine(Pens.Black, 790 - 250, 125 + 32, 790, 125 + 32)
+        g.DrawLine(Pens.Black, 790 - 250, 125 + 32, 790, 125 + 32)
 
         ' Vertical table lines run from y 202 to 532; 36 + 35 + 135 = 206 is the edge of the value
         ' columns.
-        FarPoint.DrawLine(Pens.Black, 36, 165 + 5 + 32, 36, 495 + 32 + 5)                                   'S10
-        FarPoint.DrawLine(Pens.Black, 36 + 35 + 135, 165 + 5 + 32, 36 + 35 + 135, 495 + 32 + 5)             'S20
-        FarPoint.DrawLine(Pens.Black, 359, 165 + 5 + 32, 359, 495 + 32 + 5)   'S30
-        FarPoint.DrawLine(Pens.Black, 502, 165 + 5 + 32, 502, 495 + 32 + 5)
-        FarPoint.DrawLine(Pens.Black, 790, 165 + 5 + 32, 790, 495 + 32 + 5)
+        g.DrawLine(Pens.Black, 36, 165 + 5 + 32, 36, 495 + 32 + 5)                                   'S10
+        g.DrawLine(Pens.Black, 36 + 35 + 135, 165 + 5 + 32, 36 + 35 + 135, 495 + 32 + 5)             'S20
+        g.DrawLine(Pens.Black, 359, 165 + 5 + 32, 359, 495 + 32 + 5)   'S30
+        g.DrawLine(Pens.Black, 502, 165 + 5 + 32, 502, 495 + 32 + 5)
+        g.DrawLine(Pens.Black, 790, 165 + 5 + 32, 790, 495 + 32 + 5)
 
-        FarPoint.DrawString(SelectForm.LBL_FpSpread1.Text, fontH14B, Brushes.Black, 45, 165)
+        g.DrawString(SelectForm.LBL_FpSpread1.Text, fontH14B, Brushes.Black, 45, 165)
 
 
         'S-TITLE
@@ -233,25 +233,25 @@ Public Class frmPrint
                 If SelectForm.cmb_Language.Text = "Japanese" Then
                     ' The date is today's date when the page is drawn; the English form uses the
                     ' current culture's short month name.
-                    FarPoint.DrawString(Today.ToString("yyyy年MM月dd日作成"), fontH11, Brushes.Black, 45, 210 + 30 * i)
+                    g.DrawString(Today.ToString("yyyy年MM月dd日作成"), fontH11, Brushes.Black, 45, 210 + 30 * i)
                 Else
-                    FarPoint.DrawString(Today.ToString("MMM.dd.yyyy") & " Making", fontH11, Brushes.Black, 45, 210 + 30 * i)
+                    g.DrawString(Today.ToString("MMM.dd.yyyy") & " Making", fontH11, Brushes.Black, 45, 210 + 30 * i)
                 End If
 
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Columns(0).Label, fontH10, Brushes.Black, 215 + 10, 210)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Columns(1).Label, fontH10, Brushes.Black, 215 + 150 + 10, 210)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Columns(0).Label, fontH10, Brushes.Black, 215 + 10, 210)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Columns(1).Label, fontH10, Brushes.Black, 215 + 150 + 10, 210)
                 ' Labels for rows 0 through 9 are always drawn, at y 240 to 510, whatever RowCount
                 ' is; cell values for row i go at 210 + 30 * (i + 1) to line up with them.
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(0).Label, fontH11, Brushes.Black, 45, 210 + 30 * 1)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(1).Label, fontH11, Brushes.Black, 45, 210 + 30 * 2)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(2).Label, fontH11, Brushes.Black, 45, 210 + 30 * 3)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(3).Label, fontH11, Brushes.Black, 45, 210 + 30 * 4)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(4).Label, fontH11, Brushes.Black, 45, 210 + 30 * 5)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(5).Label, fontH11, Brushes.Black, 45, 210 + 30 * 6)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(6).Label, fontH11, Brushes.Black, 45, 210 + 30 * 7)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(7).Label, fontH11, Brushes.Black, 45, 210 + 30 * 8)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(8).Label, fontH11, Brushes.Black, 45, 210 + 30 * 9)
-                FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(9).Label, fontH11, Brushes.Black, 45, 210 + 30 * 10)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(0).Label, fontH11, Brushes.Black, 45, 210 + 30 * 1)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(1).Label, fontH11, Brushes.Black, 45, 210 + 30 * 2)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(2).Label, fontH11, Brushes.Black, 45, 210 + 30 * 3)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(3).Label, fontH11, Brushes.Black, 45, 210 + 30 * 4)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(4).Label, fontH11, Brushes.Black, 45, 210 + 30 * 5)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(5).Label, fontH11, Brushes.Black, 45, 210 + 30 * 6)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(6).Label, fontH11, Brushes.Black, 45, 210 + 30 * 7)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(7).Label, fontH11, Brushes.Black, 45, 210 + 30 * 8)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(8).Label, fontH11, Brushes.Black, 45, 210 + 30 * 9)
+                g.DrawString(SelectForm.FpSpread2.ActiveSheet.Rows(9).Label, fontH11, Brushes.Black, 45, 210 + 30 * 10)
             End If
 
 
@@ -259,27 +259,27 @@ Public Class frmPrint
                 ' Empty cells print as "-----", except in the last row, whose value is drawn as it
                 ' is even when empty.
                 If SelectForm.FpSpread2.ActiveSheet.Cells(i, 0).Value = "" And i <> SelectForm.FpSpread2.ActiveSheet.RowCount - 1 Then
-                    FarPoint.DrawString("-----", fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
+                    g.DrawString("-----", fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
                 Else
-                    FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 0).Value, fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
+                    g.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 0).Value, fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
                 End If
 
                 If SelectForm.FpSpread2.ActiveSheet.Cells(i, 1).Value = "" And i <> SelectForm.FpSpread2.ActiveSheet.RowCount - 1 Then
-                    FarPoint.DrawString("-----", fontH10, Brushes.Black, 215 + 150, 210 + 30 * (i + 1))
+                    g.DrawString("-----", fontH10, Brushes.Black, 215 + 150, 210 + 30 * (i + 1))
                 Else
-                    FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 1).Value, fontH10, Brushes.Black, 215 + 150, 210 + 30 * (i + 1))
+                    g.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 1).Value, fontH10, Brushes.Black, 215 + 150, 210 + 30 * (i + 1))
                 End If
             Else
                 If SelectForm.FpSpread2.ActiveSheet.Cells(i, 0).Value = "" And i <> SelectForm.FpSpread2.ActiveSheet.RowCount - 1 Then
-                    FarPoint.DrawString("-----", fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
+                    g.DrawString("-----", fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
                 Else
-                    FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 0).Value, fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
+                    g.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 0).Value, fontH10, Brushes.Black, 215, 210 + 30 * (i + 1))
                 End If
 
                 If SelectForm.FpSpread2.ActiveSheet.Cells(i, 1).Value = "" And i <> SelectForm.FpSpread2.ActiveSheet.RowCount - 1 Then
-                    FarPoint.DrawString("-----", fontH10, Brushes.Black, 215 + 150, 210 + 30 * (i + 1))
+                    g.DrawString("-----", fontH10, Brushes.Black, 215 + 150, 210 + 30 * (i + 1))
                 Else
-                    FarPoint.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 1).Value, fontH10, Brushes.Black, 215 + 150, 210 + 30 * (i + 1))
+                    g.DrawString(SelectForm.FpSpread2.ActiveSheet.Cells(i, 1).Value, fontH10, Brushes.Black, 215 + 150, 210 + 30 * (i + 1))
                 End If
             End If
 
@@ -288,49 +288,49 @@ Public Class frmPrint
             ' do not cross the stamp image drawn at x 510 to 775.
             Select Case i
                 Case 0, 1, SelectForm.FpSpread2.ActiveSheet.RowCount
-                    FarPoint.DrawLine(Pens.Black, 36, 165 + 35 + 30 * i, 790, 165 + 35 + 30 * i)
+                    g.DrawLine(Pens.Black, 36, 165 + 35 + 30 * i, 790, 165 + 35 + 30 * i)
                 Case Else
-                    FarPoint.DrawLine(Pens.Black, 36, 165 + 35 + 30 * i, 494, 165 + 35 + 30 * i)
+                    g.DrawLine(Pens.Black, 36, 165 + 35 + 30 * i, 494, 165 + 35 + 30 * i)
             End Select
         Next i
 
         ' The closing line at 531 meets the bottom of the vertical lines drawn above.
-        FarPoint.DrawLine(Pens.Black, 36, 531, 790, 531)
+        g.DrawLine(Pens.Black, 36, 531, 790, 531)
 
         'Figure1(STAMP部の表示)
         If SelectForm.Picture1.Image.Height <> 0 Then
             ' The stamp is scaled to 265 x 165 whatever its own size.
-            FarPoint.DrawImage(SelectForm.Picture1.Image, 510, 270, 170 + 95, 120 + 45)
+            g.DrawImage(SelectForm.Picture1.Image, 510, 270, 170 + 95, 120 + 45)
         End If
 
 
         If SelectForm.cmb_Language.Text = "Japanese" Then
-            FarPoint.DrawString("選択条件", fontH12B, Brushes.Black, 45, 625)
+            g.DrawString("選択条件", fontH12B, Brushes.Black, 45, 625)
         Else
-            FarPoint.DrawString("Selection condition", fontH12B, Brushes.Black, 45, 625)
+            g.DrawString("Selection condition", fontH12B, Brushes.Black, 45, 625)
         End If
 
 
-        FarPoint.DrawString(SelectForm.LBL_Re.Text, fontH11B, Brushes.Black, 45, 650)
-        FarPoint.DrawString(SelectForm.Cmb_Re.Text, fontH11B, Brushes.Black, 323 + 45, 650)
+        g.DrawString(SelectForm.LBL_Re.Text, fontH11B, Brushes.Black, 45, 650)
+        g.DrawString(SelectForm.Cmb_Re.Text, fontH11B, Brushes.Black, 323 + 45, 650)
 
-        FarPoint.DrawString(SelectForm.LBL_Tc.Text, fontH11B, Brushes.Black, 45, 680)
-        FarPoint.DrawString(SelectForm.TXT_Tc.Value & " " & SelectForm.LBL_Tc_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 680)
+        g.DrawString(SelectForm.LBL_Tc.Text, fontH11B, Brushes.Black, 45, 680)
+        g.DrawString(SelectForm.TXT_Tc.Value & " " & SelectForm.LBL_Tc_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 680)
 
-        FarPoint.DrawString("(" & SelectForm.LBL_Pc.Text & ")", fontH11B, Brushes.Black, 117, 695)
-        FarPoint.DrawString(SelectForm.LBL_Pc_T.Text & " " & SelectForm.LBL_Pc_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 695)
+        g.DrawString("(" & SelectForm.LBL_Pc.Text & ")", fontH11B, Brushes.Black, 117, 695)
+        g.DrawString(SelectForm.LBL_Pc_T.Text & " " & SelectForm.LBL_Pc_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 695)
 
-        FarPoint.DrawString(SelectForm.LBL_Te.Text, fontH11B, Brushes.Black, 45, 725)
-        FarPoint.DrawString(SelectForm.TXT_Te.Value & " " & SelectForm.LBL_Te_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 725)
+        g.DrawString(SelectForm.LBL_Te.Text, fontH11B, Brushes.Black, 45, 725)
+        g.DrawString(SelectForm.TXT_Te.Value & " " & SelectForm.LBL_Te_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 725)
 
-        FarPoint.DrawString("(" & SelectForm.LBL_Pe.Text & ")", fontH11B, Brushes.Black, 72, 740)
-        FarPoint.DrawString(SelectForm.LBL_Pe_T.Text & " " & SelectForm.LBL_Pe_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 740)
+        g.DrawString("(" & SelectForm.LBL_Pe.Text & ")", fontH11B, Brushes.Black, 72, 740)
+        g.DrawString(SelectForm.LBL_Pe_T.Text & " " & SelectForm.LBL_Pe_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 740)
 
-        FarPoint.DrawString(SelectForm.LBL_Sc.Text, fontH11B, Brushes.Black, 45, 770)
-        FarPoint.DrawString(SelectForm.TXT_Sc.Text & " " & SelectForm.LBL_Sc_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 770)
+        g.DrawString(SelectForm.LBL_Sc.Text, fontH11B, Brushes.Black, 45, 770)
+        g.DrawString(SelectForm.TXT_Sc.Text & " " & SelectForm.LBL_Sc_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 770)
 
-        FarPoint.DrawString(SelectForm.LBL_Ld.Text, fontH11B, Brushes.Black, 45, 800)
-        FarPoint.DrawString(SelectForm.TXT_Ld.Text & " " & SelectForm.LBL_Ld_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 800)
+        g.DrawString(SelectForm.LBL_Ld.Text, fontH11B, Brushes.Black, 45, 800)
+        g.DrawString(SelectForm.TXT_Ld.Text & " " & SelectForm.LBL_Ld_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 800)
 
         If SelectForm.CaOpt_0.Checked = True Then
             ' When CaOpt_0 is checked the value is taken as kW, otherwise as USRt and converted at
@@ -339,69 +339,69 @@ Public Class frmPrint
         Else
             cacal = Convert.ToDouble(SelectForm.TXT_Ca.Value) * 3.516
         End If
-        FarPoint.DrawString(SelectForm.LBL_Ca.Text & "(kW)", fontH11B, Brushes.Black, 45, 830)
-        FarPoint.DrawString(cacal.ToString("###0.0") & "(" & (cacal / 3.516).ToString("###0.0") & "USRt)", fontH11B, Brushes.Black, 323 + 45, 830)
+        g.DrawString(SelectForm.LBL_Ca.Text & "(kW)", fontH11B, Brushes.Black, 45, 830)
+        g.DrawString(cacal.ToString("###0.0") & "(" & (cacal / 3.516).ToString("###0.0") & "USRt)", fontH11B, Brushes.Black, 323 + 45, 830)
 
 
-        FarPoint.DrawString(SelectForm.LBL_Pd.Text, fontH11B, Brushes.Black, 45, 860)
-        FarPoint.DrawString(SelectForm.TXT_Pd.Text & " " & SelectForm.LBL_PD_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 860)
+        g.DrawString(SelectForm.LBL_Pd.Text, fontH11B, Brushes.Black, 45, 860)
+        g.DrawString(SelectForm.TXT_Pd.Text & " " & SelectForm.LBL_PD_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 860)
         If SelectForm.cmb_Language.Text = "Japanese" Then
             ' The text must be longer than 29 characters here, or Substring throws; the first 29
             ' go on one line and the rest 15 units lower.
-            FarPoint.DrawString(SelectForm.LBL_Pm.Text.Substring(0, 29), fontH10B, Brushes.Black, 45, 879)
-            FarPoint.DrawString(SelectForm.LBL_Pm.Text.Substring(29, Len(SelectForm.LBL_Pm.Text) - 29), fontH10B, Brushes.Black, 45, 879 + 15)
+            g.DrawString(SelectForm.LBL_Pm.Text.Substring(0, 29), fontH10B, Brushes.Black, 45, 879)
+            g.DrawString(SelectForm.LBL_Pm.Text.Substring(29, Len(SelectForm.LBL_Pm.Text) - 29), fontH10B, Brushes.Black, 45, 879 + 15)
         Else
             ' The text must be longer than 43 characters; the character at index 42 is left out,
             ' so the line break falls on it.
-            FarPoint.DrawString(SelectForm.LBL_Pm.Text.Substring(0, 42), fontH11B, Brushes.Black, 45, 879)
-            FarPoint.DrawString(SelectForm.LBL_Pm.Text.Substring(43, Len(SelectForm.LBL_Pm.Text) - 43), fontH11B, Brushes.Black, 45, 879 + 15)
+            g.DrawString(SelectForm.LBL_Pm.Text.Substring(0, 42), fontH11B, Brushes.Black, 45, 879)
+            g.DrawString(SelectForm.LBL_Pm.Text.Substring(43, Len(SelectForm.LBL_Pm.Text) - 43), fontH11B, Brushes.Black, 45, 879 + 15)
         End If
 
 
 
-        FarPoint.DrawString(SelectForm.LBL_Df.Text, fontH11B, Brushes.Black, 45, 920)
-        FarPoint.DrawString(SelectForm.LBL_Df_T.Text & " " & SelectForm.LBL_Df_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 920)
+        g.DrawString(SelectForm.LBL_Df.Text, fontH11B, Brushes.Black, 45, 920)
+        g.DrawString(SelectForm.LBL_Df_T.Text & " " & SelectForm.LBL_Df_Ut.Text, fontH11B, Brushes.Black, 323 + 45, 920)
 
-        FarPoint.DrawString(SelectForm.LBL_Et.Text, fontH11B, Brushes.Black, 45, 950)
-        FarPoint.DrawString(SelectForm.cmb_Et.Text, fontH11B, Brushes.Black, 323 + 45, 950)
+        g.DrawString(SelectForm.LBL_Et.Text, fontH11B, Brushes.Black, 45, 950)
+        g.DrawString(SelectForm.cmb_Et.Text, fontH11B, Brushes.Black, 323 + 45, 950)
 
-        FarPoint.DrawString(SelectForm.LBL_Ct.Text, fontH11B, Brushes.Black, 45, 980)
-        FarPoint.DrawString(SelectForm.cmb_Ct.Text, fontH11B, Brushes.Black, 323 + 45, 980)
+        g.DrawString(SelectForm.LBL_Ct.Text, fontH11B, Brushes.Black, 45, 980)
+        g.DrawString(SelectForm.cmb_Ct.Text, fontH11B, Brushes.Black, 323 + 45, 980)
 
         '枠作成
-        FarPoint.DrawLine(Pens.Black, 36, 645, 502, 645)
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27, 502, 645 + 27)
+        g.DrawLine(Pens.Black, 36, 645, 502, 645)
+        g.DrawLine(Pens.Black, 36, 645 + 27, 502, 645 + 27)
 
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27 + 45, 502, 645 + 27 + 45)
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45, 502, 645 + 27 + 45 + 45)
+        g.DrawLine(Pens.Black, 36, 645 + 27 + 45, 502, 645 + 27 + 45)
+        g.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45, 502, 645 + 27 + 45 + 45)
 
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30, 502, 645 + 27 + 45 + 45 + 30)
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30)
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30)
+        g.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30, 502, 645 + 27 + 45 + 45 + 30)
+        g.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30)
+        g.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30)
 
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60)
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30)
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30 + 30)
-        FarPoint.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30 + 30 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30 + 30 + 30)
+        g.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60)
+        g.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30)
+        g.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30 + 30)
+        g.DrawLine(Pens.Black, 36, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30 + 30 + 30, 502, 645 + 27 + 45 + 45 + 30 + 30 + 30 + 60 + 30 + 30 + 30)
 
         ' The column at 359 separates the labels at x 45 from the values at x 368.
-        FarPoint.DrawLine(Pens.Black, 36, 645, 36, 1002)
-        FarPoint.DrawLine(Pens.Black, 359, 645, 359, 1002)
-        FarPoint.DrawLine(Pens.Black, 502, 645, 502, 1002)
+        g.DrawLine(Pens.Black, 36, 645, 36, 1002)
+        g.DrawLine(Pens.Black, 359, 645, 359, 1002)
+        g.DrawLine(Pens.Black, 502, 645, 502, 1002)
 
         ' This image is drawn at its own size, not scaled.
-        FarPoint.DrawImage(Main_Menu.PictureBox3.Image, 250, 1095)
+        g.DrawImage(Main_Menu.PictureBox3.Image, 250, 1095)
 
-        FarPoint.DrawString("Creative Technology & Trust", fontH11B, Brushes.Red, 378, 1100)
+        g.DrawString("Creative Technology & Trust", fontH11B, Brushes.Red, 378, 1100)
 
         '(9) 印刷対象リソースを解放する。
-        FarPoint = Nothing
+        g = Nothing
         ' The dialog closes once the page is drawn, so every read of its text boxes has to come
         ' before this.
         Me.Close()
     End Sub
 
-    Private Sub cmbCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.Close()
     End Sub
 End Class
