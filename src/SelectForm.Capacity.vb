@@ -26,8 +26,8 @@ Partial Public Class SelectForm
         Dim qrh As Double
         Dim qwh As Double
         Dim ProductTypeChk As String
-        Dim po As Double
-        Dim pi As Double
+        Dim Cap_Min As Double
+        Dim Cap_Max As Double
         Dim pi0 As Double
         Dim Pipe As String
         Dim RefName As String
@@ -57,13 +57,13 @@ Partial Public Class SelectForm
         Dim K_Value1 As Double
         Dim K_Value2 As Double
 
-        Dim corr_1 As Double
-        Dim corr_2 As Double
-        Dim corr_3 As Integer
+        Dim Pi_Value As Double
+        Dim Rad_Per_Deg As Double
+        Dim Te_Column As Integer
         Dim deg_AH As Double
 
 
-        corr_3 = 0
+        Te_Column = 0
 
         ' An empty or zero capacity leaves before the list is cleared, so the grid keeps its
         ' previous results.
@@ -79,8 +79,8 @@ Partial Public Class SelectForm
         End If
         ' -->add start 20140515
         '度をラジアンに変更
-        corr_1 = 4 * Math.Atan(1)
-        corr_2 = corr_1 / 180
+        Pi_Value = 4 * Math.Atan(1)
+        Rad_Per_Deg = Pi_Value / 180
         ' <--add end 20140515
 
         For wji = 1 To 9
@@ -213,72 +213,72 @@ Partial Public Class SelectForm
                 Cool_Cap1 = ((Chk_Cap10 * (RowPos ^ 2) + Chk_Cap11 * RowPos)) '能力計算の有効桁   '<項目15> *LO温度マップのK値を採用
                 Af = ((Chk_Cap10 * (RowPos_KK ^ 2) + Chk_Cap11 * RowPos_KK))  '<項目15> *LO温度マップのK値を採用
                 ' The formula is π·C·sinθ·(qwh − C·sinθ·cosθ), where θ = Chk_NP in degrees,
-                ' converted with corr_2.
-                Chk_Index = corr_1 * Cool_Cap1 * Math.Sin(Chk_NP * corr_2) * (qwh - Cool_Cap1 * Math.Sin(Chk_NP * corr_2) * Math.Cos(Chk_NP * corr_2))
+                ' converted with Rad_Per_Deg.
+                Chk_Index = Pi_Value * Cool_Cap1 * Math.Sin(Chk_NP * Rad_Per_Deg) * (qwh - Cool_Cap1 * Math.Sin(Chk_NP * Rad_Per_Deg) * Math.Cos(Chk_NP * Rad_Per_Deg))
                 '20151225 廃熱回収ﾕﾆｯﾄ追加 start-->
-                Chk_Index_KK = corr_1 * Af * Math.Sin(Chk_NP * corr_2) * (qwh - Af * Math.Sin(Chk_NP * corr_2) * Math.Cos(Chk_NP * corr_2))
+                Chk_Index_KK = Pi_Value * Af * Math.Sin(Chk_NP * Rad_Per_Deg) * (qwh - Af * Math.Sin(Chk_NP * Rad_Per_Deg) * Math.Cos(Chk_NP * Rad_Per_Deg))
                 '20151225 廃熱回収ﾕﾆｯﾄ追加 end<--
 
                 'add start 20150707
-                corr_3 = 0
+                Te_Column = 0
                 ' Picks the table column for the evaporating temperature in 5-degree bands: 17 for
                 ' 10 and above, down to 31 for -60 up to -55. For example, -12 gives 22, which
                 ' reads column 21. Below -60 gives 99.
                 If Val(TXT_Te.Value) >= 10 Then
-                    corr_3 = 17
+                    Te_Column = 17
                 ElseIf Val(TXT_Te.Value) < 10 And Val(TXT_Te.Value) >= 5 Then
-                    corr_3 = 18
+                    Te_Column = 18
                 ElseIf Val(TXT_Te.Value) < 5 And Val(TXT_Te.Value) >= 0 Then
-                    corr_3 = 19
+                    Te_Column = 19
                 ElseIf Val(TXT_Te.Value) < 0 And Val(TXT_Te.Value) >= -5 Then
-                    corr_3 = 20
+                    Te_Column = 20
                 ElseIf Val(TXT_Te.Value) < -5 And Val(TXT_Te.Value) >= -10 Then
-                    corr_3 = 21
+                    Te_Column = 21
                 ElseIf Val(TXT_Te.Value) < -10 And Val(TXT_Te.Value) >= -15 Then
-                    corr_3 = 22
+                    Te_Column = 22
                 ElseIf Val(TXT_Te.Value) < -15 And Val(TXT_Te.Value) >= -20 Then
-                    corr_3 = 23
+                    Te_Column = 23
                 ElseIf Val(TXT_Te.Value) < -20 And Val(TXT_Te.Value) >= -25 Then
-                    corr_3 = 24
+                    Te_Column = 24
                 ElseIf Val(TXT_Te.Value) < -25 And Val(TXT_Te.Value) >= -30 Then
-                    corr_3 = 25
+                    Te_Column = 25
                 ElseIf Val(TXT_Te.Value) < -30 And Val(TXT_Te.Value) >= -35 Then
-                    corr_3 = 26
+                    Te_Column = 26
                 ElseIf Val(TXT_Te.Value) < -35 And Val(TXT_Te.Value) >= -40 Then
-                    corr_3 = 27
+                    Te_Column = 27
                 ElseIf Val(TXT_Te.Value) < -40 And Val(TXT_Te.Value) >= -45 Then
-                    corr_3 = 28
+                    Te_Column = 28
                 ElseIf Val(TXT_Te.Value) < -45 And Val(TXT_Te.Value) >= -50 Then
-                    corr_3 = 29
+                    Te_Column = 29
                 ElseIf Val(TXT_Te.Value) < -50 And Val(TXT_Te.Value) >= -55 Then
-                    corr_3 = 30
+                    Te_Column = 30
                 ElseIf Val(TXT_Te.Value) < -55 And Val(TXT_Te.Value) >= -60 Then
-                    corr_3 = 31
+                    Te_Column = 31
                 Else
-                    corr_3 = 99
+                    Te_Column = 99
                 End If
 
                 ' A temperature outside the table bands adds no row at all.
-                If corr_3 = 99 Then
+                If Te_Column = 99 Then
                 Else
                     '20151213 KG-HC廃熱回収ユニット追加 start-->
                     K_Value1 = Chk_Index * Math.Sqrt((19.6133 * Rating * pi0)) * qrh
                     '低段側higトル追加
                     K_Value2 = Chk_Index_KK * Math.Sqrt((19.6133 * Rating_KK * pi1)) * qrh1
 
-                    ' deg_AH is the table value from column corr_3 - 1 scaled by K_Value1 /
+                    ' deg_AH is the table value from column Te_Column - 1 scaled by K_Value1 /
                     ' K_Value2. These are Doubles, so a zero or negative term gives infinity or
                     ' NaN rather than an exception, and such a value fails the band check below.
-                    deg_AH = CDbl(FpSpread3.ActiveSheet.Cells(wji, corr_3 - 1).Value) * K_Value1 / K_Value2
+                    deg_AH = CDbl(FpSpread3.ActiveSheet.Cells(wji, Te_Column - 1).Value) * K_Value1 / K_Value2
 
                     ' The accepted band is 80% to 180% of the required capacity. For example,
                     ' 35.16 kW accepts 28.128 to 63.288 kW.
-                    po = Val(Cool_Cap) * 0.8 '冷却能力からPOを作った
+                    Cap_Min = Cool_Cap * MinRang '冷却能力から下限を作った
 
-                    pi = Val(Cool_Cap) * 1.8
+                    Cap_Max = Cool_Cap * MaxRang
 
                     '通常仕様
-                    If deg_AH >= po And deg_AH <= pi Then
+                    If deg_AH >= Cap_Min And deg_AH <= Cap_Max Then
                         wjk = wjk + 1
                         ' Fields in order are: difference, pipe, pipe type, equalizer, connection,
                         ' size, sub sizes, capacity. The first field pads to at least three
