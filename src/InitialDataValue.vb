@@ -99,7 +99,7 @@ Module InitialDataValue
     Public Const selectBTN_Cap_JP As String = "選択"
 
     '選択結果
-    Public Const LBL_vaSpread1_Cap_JP As String = "選択結果"
+    Public Const LBL_FpSpread1_Cap_JP As String = "選択結果"
 
     '凝縮温度単位（℃）
     Public Const LBL_Tc_Ut_Cap_JP As String = "℃"
@@ -141,7 +141,7 @@ Module InitialDataValue
     Public Const selectBTN_Cap_En As String = "Select"
 
     '選択結果
-    Public Const LBL_vaSpread1_CAP_En As String = "Selection result"
+    Public Const LBL_FpSpread1_CAP_En As String = "Selection result"
 
     '選択結果スプレッドのヘッダ（日本語）
     Private Const Col_H01_JP As String = "候補１"
@@ -282,17 +282,17 @@ Module InitialDataValue
 
 
             '接続方式
-            .LBL_Ct.Text = "接続方式"
+            .LBL_Ct.Text = LBL_Ct_Cap_JP
             'フォントの記憶域(日本語)
             .LBL_Ct.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
 
             '均圧方式
-            .LBL_Et.Text = "均圧方式"
+            .LBL_Et.Text = LBL_Et_Cap_Jp
             'フォントの記憶域(日本語)
             .LBL_Et.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
 
             '選択結果
-            .LBL_FpSpread1.Text = Main_Menu.ProductType.Text & " " & "選択結果"
+            .LBL_FpSpread1.Text = Main_Menu.ProductType.Text & " " & LBL_FpSpread1_Cap_JP
             'フォントの記憶域(日本語)
             .LBL_FpSpread1.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
 
@@ -347,8 +347,8 @@ Module InitialDataValue
             .ActiveSheet.Rows(1).Label = row_H02_JP
             .ActiveSheet.Rows(2).Label = row_H03_JP
             .ActiveSheet.Rows(3).Label = row_H04_JP
-            .ActiveSheet.Rows(4).Label = "均圧方式"
-            .ActiveSheet.Rows(5).Label = "接続方式"
+            .ActiveSheet.Rows(4).Label = row_H05_JP
+            .ActiveSheet.Rows(5).Label = row_H06_JP
             .ActiveSheet.Rows(6).Label = row_H07_JP
             .ActiveSheet.Rows(7).Label = row_H08_JP
             .ActiveSheet.Rows(8).Label = row_H09_JP
@@ -481,17 +481,17 @@ Module InitialDataValue
             .LBL_Df.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
 
             '接続方式
-            .LBL_Ct.Text = "Connection type"
+            .LBL_Ct.Text = LBL_Ct_Cap_En
             'フォントの記憶域(英語)
             .LBL_Ct.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
 
             '均圧方式
-            .LBL_Et.Text = "Equalizer type"
+            .LBL_Et.Text = LBL_Et_Cap_En
             'フォントの記憶域(英語)
             .LBL_Et.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
 
             '選択結果
-            .LBL_FpSpread1.Text = Main_Menu.ProductType.Text & " " & "Selection result"
+            .LBL_FpSpread1.Text = Main_Menu.ProductType.Text & " " & LBL_FpSpread1_CAP_En
             'フォントの記憶域(英語)
             .LBL_FpSpread1.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
 

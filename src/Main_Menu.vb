@@ -18,7 +18,7 @@ Public Class Main_Menu
         End If
 
         ' タイトル
-        Label1.Text = "Creative Technology && Trust"
+        Label1.Text = logCap
 
         MainMenuCapSet()
     End Sub

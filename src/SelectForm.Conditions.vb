@@ -260,21 +260,21 @@ Partial Public Class SelectForm
             ' A fixed offset per refrigerant is added to Te, for example R22 at -10 gives -6.5; a
             ' refrigerant not listed leaves dbTemp at 0.
             Case "R22"
-                dbTemp = Convert.ToDouble(TXT_Te.Value) + 3.5
+                dbTemp = Convert.ToDouble(TXT_Te.Value) + HeatR22
             Case "R134a"
-                dbTemp = Convert.ToDouble(TXT_Te.Value) + 4
+                dbTemp = Convert.ToDouble(TXT_Te.Value) + HeatR134a
             Case "R404A"
                 dbTemp = Convert.ToDouble(TXT_Te.Value) + HeatR404A
             Case "R407C"
-                dbTemp = Convert.ToDouble(TXT_Te.Value) + 3.5
+                dbTemp = Convert.ToDouble(TXT_Te.Value) + HeatR407C
             Case "R410A"
-                dbTemp = Convert.ToDouble(TXT_Te.Value) + 3.5
+                dbTemp = Convert.ToDouble(TXT_Te.Value) + HeatR410A
             Case "R448A"
-                dbTemp = Convert.ToDouble(TXT_Te.Value) + 3.5
+                dbTemp = Convert.ToDouble(TXT_Te.Value) + HeatR448A
             Case "R449A"
-                dbTemp = Convert.ToDouble(TXT_Te.Value) + 3.5
+                dbTemp = Convert.ToDouble(TXT_Te.Value) + HeatR449A
             Case "R407H"
-                dbTemp = Convert.ToDouble(TXT_Te.Value) + 3.5
+                dbTemp = Convert.ToDouble(TXT_Te.Value) + HeatR407H
 
         End Select
 
@@ -338,21 +338,21 @@ Partial Public Class SelectForm
         ' -11.5; a refrigerant not listed keeps the stepped value.
         Select Case Cmb_Re.Text
             Case "R22"
-                dbTemp = dbTemp + 3.5
+                dbTemp = dbTemp + HeatR22
             Case "R134a"
-                dbTemp = dbTemp + 4
+                dbTemp = dbTemp + HeatR134a
             Case "R404A"
                 dbTemp = dbTemp + HeatR404A
             Case "R407C"
-                dbTemp = dbTemp + 3.5
+                dbTemp = dbTemp + HeatR407C
             Case "R410A"
-                dbTemp = dbTemp + 3.5
+                dbTemp = dbTemp + HeatR410A
             Case "R448A"
-                dbTemp = dbTemp + 3.5
+                dbTemp = dbTemp + HeatR448A
             Case "R449A"
-                dbTemp = dbTemp + 3.5
+                dbTemp = dbTemp + HeatR449A
             Case "R407H"
-                dbTemp = dbTemp + 3.5
+                dbTemp = dbTemp + HeatR407H
         End Select
         For iRowClm = 0 To FpSpread1.ActiveSheet.RowCount - 1
 

@@ -27,8 +27,8 @@ Partial Public Class SelectForm
 			TXT_Te.Value = "-25.0"
 			TXT_Te_UPDOWN.Text = "-250"
 			'---2009.01.26---蒸発温度範囲を変更。
-			Slider_Tc.Minimum = 20
-			Slider_Tc.Maximum = 50
+			Slider_Tc.Minimum = SliderMinimum
+			Slider_Tc.Maximum = SliderMaximum
 			TXT_Tc.Minimum = -200
 			Slider_Tc.Minimum = 20 * -1
 			TXT_Sc.Maximum = 700
@@ -51,7 +51,7 @@ Partial Public Class SelectForm
 		Pc_SET() 'System Evaporating Capacity Setting
 		Pe_SET() 'Setting of Capacity
 		Ld_SET() 'Unselect Btn N0.2 2004/4/26　追加
-		LBL_Corp.Text = "Creative Technology && Trust"
+		LBL_Corp.Text = logCap
 		' Set last, so that Cmb_Re_TextChanged ignores the text changes made while the form loads;
 		' until then only the explicit calls above run.
 		intFlg = 1
@@ -349,10 +349,10 @@ Partial Public Class SelectForm
 			' An FSE result also shows the note about the FRE type.
 			If CStr(FpSpread2.ActiveSheet.Cells(0, 0).Value).Substring(0, 3) Like "FSE*" Then
 				If (cmb_Language.Text = "Japanese") Then '---Add Message   2011.06.29
-					LBL_INFO.Text = "同一性能でFREタイプもございます。(特注)"
+					LBL_INFO.Text = LBL_Info_JP
 
 				Else
-					LBL_INFO.Text = "It is the same performance and there is FRE type.( only available by order )"
+					LBL_INFO.Text = LBL_Info_En
 
 				End If
 			End If
