@@ -204,14 +204,13 @@ Module InitialDataValue
         'フォントタイプ
         FontN = "ＭＳ Ｐ明朝"
         'フォントサイズ
-        FontS = ("11")
+        FontS = 11
         'フォントスタイル BOLD
-        FontB = (True)
+        FontB = True
 
         'ラベル・テキストボックスのクライアント領域側を更新（日本語設定）
         With SelectForm
             '凝縮温度単位（℃）
-            .LBL_Tc_Ut.Text = Unit_Cap
             .LBL_Tc_Ut.Text = Unit_Cap
             ' The unit labels use a fixed 12 pt font rather than FontS, so changing FontS does not
             ' resize them.
@@ -232,69 +231,69 @@ Module InitialDataValue
             '冷媒
             .LBL_Re.Text = LBL_Re_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Re.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Re.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
             '凝縮温度
             .LBL_Tc.Text = LBL_Tc_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Tc.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Tc.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
             '蒸発温度
             .LBL_Te.Text = LBL_Te_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Te.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Te.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
 
             'サブクール
             .LBL_Sc.Text = LBL_Sc_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Sc.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Sc.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
 
             '液温
             .LBL_Ld.Text = LBL_Ld_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Ld.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Ld.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
 
             '冷却能力
             .LBL_Ca.Text = LBL_Ca_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Ca.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Ca.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
 
             '標準圧力降下
             .LBL_Pd.Text = LBL_Pd_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Pd.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Pd.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
 
             '標準圧力降下　詳細（液ライン、ドライヤー、電磁弁、サイトグラス等）
             .LBL_Pm.Text = LBL_Pm_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Pm.Font = New System.Drawing.Font(FontN, FontS - 2, FontStyle.Regular, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Pm.Font = New System.Drawing.Font(FontN, FontS - 2, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
 
             '弁前後の圧力差
             .LBL_Df.Text = LBL_Df_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Df.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Df.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
 
             '接続方式
             .LBL_Ct.Text = LBL_Ct_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_Ct.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Ct.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
             '均圧方式
             .LBL_Et.Text = LBL_Et_Cap_Jp
             'フォントの記憶域(日本語)
-            .LBL_Et.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_Et.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
             '選択結果
             .LBL_FpSpread1.Text = Main_Menu.ProductType.Text & " " & LBL_FpSpread1_Cap_JP
             'フォントの記憶域(日本語)
-            .LBL_FpSpread1.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_JP, Byte))
+            .LBL_FpSpread1.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_JP, Byte))
 
             ' Information
             'フォントの記憶域(日本語)
@@ -410,7 +409,7 @@ Module InitialDataValue
         'フォントサイズ
         FontS = 11
         'フォントスタイル BOLD
-        FontB = (True)
+        FontB = True
 
         'ラベル・テキストボックスのクライアント領域側を更新（英語設定）
         With SelectForm
@@ -438,66 +437,66 @@ Module InitialDataValue
             '冷媒
             .LBL_Re.Text = LBL_Re_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Re.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Re.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '凝縮温度
             .LBL_Tc.Text = LBL_Tc_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Tc.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Tc.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '蒸発温度
             .LBL_Te.Text = LBL_Te_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Te.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Te.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             'サブクール
             .LBL_Sc.Text = LBL_Sc_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Sc.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Sc.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '液温
             .LBL_Ld.Text = LBL_Ld_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Ld.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Ld.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '冷却能力
             .LBL_Ca.Text = LBL_Ca_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Ca.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Ca.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '標準圧力降下
             .LBL_Pd.Text = LBL_Pd_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Pd.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Pd.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '標準圧力降下(液ライン、ドライヤー、電磁弁、サイトグラス等)
             .LBL_Pm.Text = LBL_Pm_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Pm.Font = New System.Drawing.Font(FontN, FontS - 3, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Pm.Font = New System.Drawing.Font(FontN, FontS - 3, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '弁前後の圧力差
             .LBL_Df.Text = LBL_Df_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Df.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Df.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '接続方式
             .LBL_Ct.Text = LBL_Ct_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Ct.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Ct.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '均圧方式
             .LBL_Et.Text = LBL_Et_Cap_En
             'フォントの記憶域(英語)
-            .LBL_Et.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_Et.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '選択結果
             .LBL_FpSpread1.Text = Main_Menu.ProductType.Text & " " & LBL_FpSpread1_CAP_En
             'フォントの記憶域(英語)
-            .LBL_FpSpread1.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_FpSpread1.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
 
             ' Information
-            .LBL_INFO.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .LBL_INFO.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
             '均圧方式がInternalならば内部均圧に、External（外部均圧）ならば外部均圧
             Dim cmb_Et_MES As String = .cmb_Et.Text
@@ -530,20 +529,19 @@ Module InitialDataValue
             '英語文字記憶域
             .cmb_Et.Font = New System.Drawing.Font(FontN, FontS, _
                 FontStyle.Bold, _
-                 CType(System.Drawing.GraphicsUnit.Point, _
-                        System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+                 System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
 
             '選択ボタン
             .SelectBTN.Text = selectBTN_Cap_En
             'フォントの記憶域(英語)
-            .SelectBTN.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, CType(System.Drawing.GraphicsUnit.Point, System.Drawing.GraphicsUnit), CType(FontC_def, Byte))
+            .SelectBTN.Font = New System.Drawing.Font(FontN, FontS, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(FontC_def, Byte))
 
         End With
 
         With SelectForm.FpSpread2
             'タイトル情報(英語)
-            .Font = (New System.Drawing.Font(FontN, FontS - 1))
+            .Font = New System.Drawing.Font(FontN, FontS - 1)
 
             ' The labels must stay in the same row and column positions as in Japanese_Set, so
             ' that results written by index keep matching their headers in both languages.

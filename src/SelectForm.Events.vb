@@ -267,7 +267,7 @@ Partial Public Class SelectForm
 		ElseIf Convert.ToDouble(TXT_Pd.Value) < 0 Then
 			TXT_Pd.Text = 0
 		End If
-		If Convert.ToDouble(Convert.ToDouble(TXT_Pd.Value) * 100).ToString("##0") > 25 Then
+		If (Convert.ToDouble(TXT_Pd.Value) * 100).ToString("##0") > 25 Then
 			TXT_Pd.Value = "0.25"
 		End If
 

@@ -1,6 +1,5 @@
 Imports System.Drawing.Printing
 Imports System.Math
-Imports PRMN000100.CommonConst
 Imports FarPoint.Win.Spread.CellType
 Imports System.Runtime.InteropServices
 
@@ -24,10 +23,10 @@ Partial Public Class SelectForm
     Private Hc_RowPos_2 As Integer
     Private Ld_RowPos_2 As Integer
 
-    Private Fix_Pc_T As [Double]     '凝縮器温度の入力値　当関数向け
-    Private Fix_Pe_T As [Double]     '蒸発器温度の入力値　当関数向け
-    Private Fix_T As [Double]        '比較の為の基準値を入力値より取得
-    Private Fix_Sc As [Double]       '過冷却度の未到達度を算出する為の値
+    Private Fix_Pc_T As Double     '凝縮器温度の入力値　当関数向け
+    Private Fix_Pe_T As Double     '蒸発器温度の入力値　当関数向け
+    Private Fix_T As Double        '比較の為の基準値を入力値より取得
+    Private Fix_Sc As Double       '過冷却度の未到達度を算出する為の値
 
     Private Const HeatR134a As Double = 4.0
     Private Const HeatR22 As Double = 3.5
