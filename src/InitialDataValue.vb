@@ -599,7 +599,7 @@ Module InitialDataValue
 
     End Structure
     '冷媒情報取込（M01)
-    Dim pstc As M01Record
+    Dim RefrigerantRec As M01Record
 
 
     '冷媒取り込み処理 
@@ -616,32 +616,32 @@ Module InitialDataValue
 
         With SelectForm
             Do Until EOF(1)
-                FileGet(1, pstc)
+                FileGet(1, RefrigerantRec)
                 ' Records with ID 0 are skipped entirely, with no combo entry and no grid row.
                 ' intCnt only advances for kept records, so FpSpread1 rows stay contiguous.
-                If pstc.ID <> 0 Then
+                If RefrigerantRec.ID <> 0 Then
                     ' Duplicates are suppressed only against the previous kept record. The combo
                     ' gets one entry per run of identical consecutive names, so the file is
                     ' expected to be grouped by refrigerant.
-                    If Trim(pstc.D00) <> pref_str Then
-                        SelectForm.Cmb_Re.Items.Add(Trim(pstc.D00))
-                        pref_str = Trim(pstc.D00)
+                    If Trim(RefrigerantRec.D00) <> pref_str Then
+                        SelectForm.Cmb_Re.Items.Add(Trim(RefrigerantRec.D00))
+                        pref_str = Trim(RefrigerantRec.D00)
 
                     End If
                     .FpSpread1.ActiveSheet.RowCount += 1
 
                     ' The grid column index equals the field position: column 0 is the trimmed D00
                     ' name, and columns 1 to 9 are D01 to D09.
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 0).Value = Trim(pstc.D00)
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 1).Value = pstc.D01
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 2).Value = pstc.D02
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 3).Value = pstc.D03
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 4).Value = pstc.D04
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 5).Value = pstc.D05
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 6).Value = pstc.D06
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 7).Value = pstc.D07
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 8).Value = pstc.D08
-                    .FpSpread1.ActiveSheet.Cells(intCnt, 9).Value = pstc.D09
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 0).Value = Trim(RefrigerantRec.D00)
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 1).Value = RefrigerantRec.D01
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 2).Value = RefrigerantRec.D02
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 3).Value = RefrigerantRec.D03
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 4).Value = RefrigerantRec.D04
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 5).Value = RefrigerantRec.D05
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 6).Value = RefrigerantRec.D06
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 7).Value = RefrigerantRec.D07
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 8).Value = RefrigerantRec.D08
+                    .FpSpread1.ActiveSheet.Cells(intCnt, 9).Value = RefrigerantRec.D09
 
                     intCnt += 1
                 End If
@@ -710,7 +710,7 @@ Module InitialDataValue
     End Structure
 
     '製品情報
-    Dim pstc2 As M04Record
+    Dim ProductRec As M04Record
 
     Function Product_Import()
 
@@ -724,42 +724,42 @@ Module InitialDataValue
             Do Until EOF(1)
                 ' Unlike Refrigerant_Import, every record becomes a row whatever its ID, and ID
                 ' itself is not copied to the grid.
-                FileGet(1, pstc2)
+                FileGet(1, ProductRec)
                 .FpSpread3.ActiveSheet.RowCount += 1
 
                 ' Grid columns 0 to 30 hold D01 to D31 in order, with string fields trimmed of
                 ' their padding.
-                .FpSpread3.ActiveSheet.Cells(intCnt, 0).Value = Trim(pstc2.D01)
-                .FpSpread3.ActiveSheet.Cells(intCnt, 1).Value = Trim(pstc2.D02)
-                .FpSpread3.ActiveSheet.Cells(intCnt, 2).Value = Trim(pstc2.D03)
-                .FpSpread3.ActiveSheet.Cells(intCnt, 3).Value = pstc2.D04
-                .FpSpread3.ActiveSheet.Cells(intCnt, 4).Value = pstc2.D05
-                .FpSpread3.ActiveSheet.Cells(intCnt, 5).Value = Trim(pstc2.D06)
-                .FpSpread3.ActiveSheet.Cells(intCnt, 6).Value = Trim(pstc2.D07)
-                .FpSpread3.ActiveSheet.Cells(intCnt, 7).Value = Trim(pstc2.D08)
-                .FpSpread3.ActiveSheet.Cells(intCnt, 8).Value = Trim(pstc2.D09)
-                .FpSpread3.ActiveSheet.Cells(intCnt, 9).Value = Trim(pstc2.D10)
-                .FpSpread3.ActiveSheet.Cells(intCnt, 10).Value = Trim(pstc2.D11)
-                .FpSpread3.ActiveSheet.Cells(intCnt, 11).Value = pstc2.D12
-                .FpSpread3.ActiveSheet.Cells(intCnt, 12).Value = pstc2.D13
-                .FpSpread3.ActiveSheet.Cells(intCnt, 13).Value = pstc2.D14
-                .FpSpread3.ActiveSheet.Cells(intCnt, 14).Value = pstc2.D15
-                .FpSpread3.ActiveSheet.Cells(intCnt, 15).Value = pstc2.D16
-                .FpSpread3.ActiveSheet.Cells(intCnt, 16).Value = pstc2.D17
-                .FpSpread3.ActiveSheet.Cells(intCnt, 17).Value = pstc2.D18
-                .FpSpread3.ActiveSheet.Cells(intCnt, 18).Value = pstc2.D19
-                .FpSpread3.ActiveSheet.Cells(intCnt, 19).Value = pstc2.D20
-                .FpSpread3.ActiveSheet.Cells(intCnt, 20).Value = pstc2.D21
-                .FpSpread3.ActiveSheet.Cells(intCnt, 21).Value = pstc2.D22
-                .FpSpread3.ActiveSheet.Cells(intCnt, 22).Value = pstc2.D23
-                .FpSpread3.ActiveSheet.Cells(intCnt, 23).Value = pstc2.D24
-                .FpSpread3.ActiveSheet.Cells(intCnt, 24).Value = pstc2.D25
-                .FpSpread3.ActiveSheet.Cells(intCnt, 25).Value = pstc2.D26
-                .FpSpread3.ActiveSheet.Cells(intCnt, 26).Value = pstc2.D27
-                .FpSpread3.ActiveSheet.Cells(intCnt, 27).Value = pstc2.D28
-                .FpSpread3.ActiveSheet.Cells(intCnt, 28).Value = pstc2.D29
-                .FpSpread3.ActiveSheet.Cells(intCnt, 29).Value = pstc2.D30
-                .FpSpread3.ActiveSheet.Cells(intCnt, 30).Value = pstc2.D31
+                .FpSpread3.ActiveSheet.Cells(intCnt, 0).Value = Trim(ProductRec.D01)
+                .FpSpread3.ActiveSheet.Cells(intCnt, 1).Value = Trim(ProductRec.D02)
+                .FpSpread3.ActiveSheet.Cells(intCnt, 2).Value = Trim(ProductRec.D03)
+                .FpSpread3.ActiveSheet.Cells(intCnt, 3).Value = ProductRec.D04
+                .FpSpread3.ActiveSheet.Cells(intCnt, 4).Value = ProductRec.D05
+                .FpSpread3.ActiveSheet.Cells(intCnt, 5).Value = Trim(ProductRec.D06)
+                .FpSpread3.ActiveSheet.Cells(intCnt, 6).Value = Trim(ProductRec.D07)
+                .FpSpread3.ActiveSheet.Cells(intCnt, 7).Value = Trim(ProductRec.D08)
+                .FpSpread3.ActiveSheet.Cells(intCnt, 8).Value = Trim(ProductRec.D09)
+                .FpSpread3.ActiveSheet.Cells(intCnt, 9).Value = Trim(ProductRec.D10)
+                .FpSpread3.ActiveSheet.Cells(intCnt, 10).Value = Trim(ProductRec.D11)
+                .FpSpread3.ActiveSheet.Cells(intCnt, 11).Value = ProductRec.D12
+                .FpSpread3.ActiveSheet.Cells(intCnt, 12).Value = ProductRec.D13
+                .FpSpread3.ActiveSheet.Cells(intCnt, 13).Value = ProductRec.D14
+                .FpSpread3.ActiveSheet.Cells(intCnt, 14).Value = ProductRec.D15
+                .FpSpread3.ActiveSheet.Cells(intCnt, 15).Value = ProductRec.D16
+                .FpSpread3.ActiveSheet.Cells(intCnt, 16).Value = ProductRec.D17
+                .FpSpread3.ActiveSheet.Cells(intCnt, 17).Value = ProductRec.D18
+                .FpSpread3.ActiveSheet.Cells(intCnt, 18).Value = ProductRec.D19
+                .FpSpread3.ActiveSheet.Cells(intCnt, 19).Value = ProductRec.D20
+                .FpSpread3.ActiveSheet.Cells(intCnt, 20).Value = ProductRec.D21
+                .FpSpread3.ActiveSheet.Cells(intCnt, 21).Value = ProductRec.D22
+                .FpSpread3.ActiveSheet.Cells(intCnt, 22).Value = ProductRec.D23
+                .FpSpread3.ActiveSheet.Cells(intCnt, 23).Value = ProductRec.D24
+                .FpSpread3.ActiveSheet.Cells(intCnt, 24).Value = ProductRec.D25
+                .FpSpread3.ActiveSheet.Cells(intCnt, 25).Value = ProductRec.D26
+                .FpSpread3.ActiveSheet.Cells(intCnt, 26).Value = ProductRec.D27
+                .FpSpread3.ActiveSheet.Cells(intCnt, 27).Value = ProductRec.D28
+                .FpSpread3.ActiveSheet.Cells(intCnt, 28).Value = ProductRec.D29
+                .FpSpread3.ActiveSheet.Cells(intCnt, 29).Value = ProductRec.D30
+                .FpSpread3.ActiveSheet.Cells(intCnt, 30).Value = ProductRec.D31
 
                 intCnt = intCnt + 1
             Loop
