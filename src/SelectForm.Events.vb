@@ -499,7 +499,7 @@ Partial Public Class SelectForm
 		TXT_Te_UPDOWN.Text = "0"
 		TXT_Sc.Text = "0.0"
 		TXT_Sc_UPDOWN.Text = "0"
-		TXT_Ca.Text = "0.0"
+		TXT_Ca.Value = "0.0"
 		TXT_Ca_UPDOWN.Text = "1"
 		Init_Set() 'Set Initial Values
 

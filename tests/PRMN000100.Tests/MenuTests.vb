@@ -34,6 +34,18 @@ Public Class MenuTests
                    Ui.ChoosingFile(Sub() form.mOpen.PerformClick(), file)
                    Assert.Equal("100.0", form.TXT_Ca.Text)
                    Assert.Null(form.FpSpread2.ActiveSheet.Cells(0, 0).Value)
+                   ' Conditions typed as a user does come back after Initialization too.
+                   Ui.Typing(form.TXT_Te, "-20")
+                   Ui.Typing(form.TXT_Sc, "3")
+                   Ui.Typing(form.TXT_Ca, "3")
+                   form.SelectBTN.PerformClick()
+                   ' Otherwise the save dialog first asks before overwriting the earlier file.
+                   IO.File.Delete(file)
+                   Ui.ChoosingFile(Sub() form.mSave.PerformClick(), file)
+                   form.mClear.PerformClick()
+                   Ui.ChoosingFile(Sub() form.mOpen.PerformClick(), file)
+                   Assert.Equal({"-20.0", "3.0", "3.0"}, {form.TXT_Te.Text, form.TXT_Sc.Text, form.TXT_Ca.Text})
+                   Assert.Equal("TXA-2H34", form.FpSpread2.ActiveSheet.Cells(0, 0).Value)
                End Sub)
         IO.File.Delete(file)
     End Sub

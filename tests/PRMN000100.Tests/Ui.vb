@@ -44,6 +44,13 @@ Friend Module Ui
         Return MyProject.Forms.SelectForm
     End Function
 
+    ''' <summary>Types the text into the number box and presses Enter, as a user enters a condition.</summary>
+    Friend Sub Typing(ByVal box As NumericUpDown, ByVal text As String)
+        box.Focus()
+        box.Controls.OfType(Of TextBox).First().Text = text
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box.FindForm(), {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
     ''' <summary>Runs the action and hands each modal window it opens to the answer, which closes it.</summary>
     Friend Sub Answering(ByVal action As Action, ByVal answer As Action(Of Form))
         Dim known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
