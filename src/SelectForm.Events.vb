@@ -497,7 +497,7 @@ Partial Public Class SelectForm
 		TXT_Tc_UPDOWN.Text = "380"
 		TXT_Te.Value = "0.0"
 		TXT_Te_UPDOWN.Text = "0"
-		TXT_Sc.Text = "0.0"
+		TXT_Sc.Value = "0.0"
 		TXT_Sc_UPDOWN.Text = "0"
 		TXT_Ca.Value = "0.0"
 		TXT_Ca_UPDOWN.Text = "1"

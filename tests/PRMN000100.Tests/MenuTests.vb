@@ -128,8 +128,10 @@ Public Class MenuTests
     Public Sub Initialization_PutsTheInputsBack()
         Ui.Run(Sub()
                    Dim form As SelectForm = AfterSelect("en_US.UTF-8")
+                   Ui.Typing(form.TXT_Sc, "3")
                    form.mClear.PerformClick()
                    Assert.Equal({"38.0", "0.0", "0.0", "0.0"}, {form.TXT_Tc.Text, form.TXT_Te.Text, form.TXT_Sc.Text, form.TXT_Ca.Text})
+                   Assert.Equal("38.0", form.LBL_Ld_T.Text)
                    Assert.Null(form.FpSpread2.ActiveSheet.Cells(0, 0).Value)
                End Sub)
     End Sub
